@@ -62,9 +62,9 @@ Public Class frmApresentacao
     End Sub
 
     Private Sub btnAnterior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnterior.Click
-        ' 0 is the first slot. Both ends show the same message text.
+        ' 0 is the first slot.
         If Index = 0 Then
-            MsgBox("Chegou ao seu ultimo contacto da sua agenda!", MsgBoxStyle.Exclamation, "AVISO!!!")
+            MsgBox("Chegou ao seu primeiro contacto da sua agenda!", MsgBoxStyle.Exclamation, "AVISO!!!")
         Else
             Index -= 1
             procAfixa(Index)
@@ -142,7 +142,7 @@ Public Class frmApresentacao
         Me.Hide()
     End Sub
 
-    Private Sub Btnordenar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Btnordenar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnordenar.Click
         Dim intI As Integer, intJ As Integer
         Dim strEmail As String, strSexo As String, strTelefone As String
         Dim strNome As String, strApelido As String, strEmpresa As String

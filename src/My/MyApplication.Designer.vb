@@ -6,5 +6,8 @@ Namespace My
     
     Partial Friend Class MyApplication
         
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Ajenda__2_.frmPrincipal
+        End Sub
     End Class
 End Namespace
