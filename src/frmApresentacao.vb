@@ -29,6 +29,10 @@ Public Class frmApresentacao
             txtTelefone.Text = ArrayAgenda(Index).Telefone
             TxtCelular.Text = ArrayAgenda(Index).Celular
             txtEmpresa.Text = ArrayAgenda(Index).Empresa
+            ' An entry with no stored date shows today. Mono does not repaint the picker for an
+            ' empty date by itself.
+            DateTimePicker1.Text = ArrayAgenda(Index).datadeNascimento
+            DateTimePicker1.Invalidate()
             ' Any Sexo other than "Feminino", including an empty one, checks Masculino.
             If ArrayAgenda(Index).Sexo = "Feminino" Then
                 RadFeminino.Checked = True
@@ -96,38 +100,41 @@ Public Class frmApresentacao
     Private Sub BtnProcurarApelido_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnApelido.Click
 
         ' Index is shared with navigation and saving, so a search moves the current entry. Each
-        ' match is shown in turn and the last one stays on screen, while Index ends at 14 whatever
-        ' matched.
+        ' match is shown in turn and the last one stays on screen, and Index is left on the entry
+        ' shown.
         Index = 0
-        While (Index < 14)
+        While (Index <= 14)
             If (ArrayAgenda(Index).Apelido = TxtDados.Text) Then
                 procAfixa(Index)
             End If
             Index += 1
         End While
+        Index = Val(TxtIndex.Text)
     End Sub
 
     Private Sub BtnProcurarEmpresa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEmpresa.Click
         ' Same scan as the surname search, comparing Empresa.
         Index = 0
-        While (Index < 14)
+        While (Index <= 14)
             If (ArrayAgenda(Index).Empresa = TxtDados.Text) Then
                 procAfixa(Index)
             End If
             Index += 1
         End While
+        Index = Val(TxtIndex.Text)
     End Sub
 
 
     Private Sub btnProcurarNome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNome.Click
         ' Same scan as the surname search, comparing Nome.
         Index = 0
-        While (Index < 14)
+        While (Index <= 14)
             If (ArrayAgenda(Index).Nome = TxtDados.Text) Then
                 procAfixa(Index)
             End If
             Index += 1
         End While
+        Index = Val(TxtIndex.Text)
     End Sub
 
     Private Sub mnuAjuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAjuda.Click
@@ -192,13 +199,12 @@ Public Class frmApresentacao
         procAfixa(intI)
     End Sub
 
-    Public Sub ProcGravar(ByVal intIndex As Integer)
+    Public Sub ProcGravar(ByVal Index As Integer)
         Try
             ' Nothing is saved, and no message appears, unless name, surname, phone and mobile are
             ' all filled. Email and company may be empty.
             If (txtnome.Text <> "") And (txtApelido.Text <> "") And (txtTelefone.Text <> "") And (TxtCelular.Text <> "") Then
-                ' Saves into the shared Index, which is the entry last shown by navigation or
-                ' search.
+                ' Saves into the slot given, as procAfixa shows the slot given.
                 ArrayAgenda(Index).Nome = txtnome.Text
                 ArrayAgenda(Index).Apelido = txtApelido.Text
                 ArrayAgenda(Index).Telefone = txtTelefone.Text
@@ -226,6 +232,8 @@ Public Class frmApresentacao
 
         ' Cleared first so that repeated clicks don't add the same lines again.
         lstListar.Items.Clear()
+        ' A local Index, so that listing leaves the shared one on the entry shown.
+        Dim Index As Integer
         If rdNome.Checked = True Then
             For Index = 0 To 14
                 ' Empty slots are skipped, so the list can hold fewer than fifteen lines.

@@ -24,6 +24,8 @@ Public Class frmManutencao
             txtTelefone.Text = ArrayAgenda(Index).Telefone
             TxtCelular.Text = ArrayAgenda(Index).Celular
             txtEmpresa.Text = ArrayAgenda(Index).Empresa
+            DateTimePicker1.Text = ArrayAgenda(Index).datadeNascimento
+            DateTimePicker1.Invalidate()
             If ArrayAgenda(Index).Sexo = "Feminino" Then
                 RadFeminino.Checked = True
             Else

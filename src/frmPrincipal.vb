@@ -63,10 +63,10 @@ Public Class frmPrincipal
                     Index += 1
                     cont += 1
                 End While
-                leitura.Close()
             Catch
                 MsgBox("Erro na leitura do arquivo!")
             Finally
+                leitura.Close()
                 ' This also runs after a read error, so the count shown is the contacts completed
                 ' before the failure.
                 MsgBox("Foram encontrados " & cont & " contatos do arquivo", MsgBoxStyle.Information, "Leitura do arquivo")

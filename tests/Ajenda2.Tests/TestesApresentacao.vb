@@ -46,10 +46,15 @@ Public Class TestesApresentacao
 
     <Fact>
     Public Sub Pesquisa_PorNomeApelidoEEmpresaMostraOUltimoEncontrado()
+        Poe(14, "Eva")
         Dim apresentacao = Abre()
         apresentacao.TxtDados.Text = "Ana"
         apresentacao.btnNome.PerformClick()
         Assert.Equal("1", apresentacao.TxtIndex.Text)
+        Assert.Equal(1, Index)
+        apresentacao.TxtDados.Text = "Eva"
+        apresentacao.btnNome.PerformClick()
+        Assert.Equal("14", apresentacao.TxtIndex.Text)
         apresentacao.TxtDados.Text = "Costa"
         apresentacao.BtnApelido.PerformClick()
         Assert.Equal("Rui", apresentacao.txtnome.Text)
@@ -68,6 +73,8 @@ Public Class TestesApresentacao
         apresentacao.rdNome.Checked = True
         apresentacao.BtnListar.PerformClick()
         Assert.Equal({"Zé ", "Ana ", "Rui "}, apresentacao.lstListar.Items.Cast(Of String))
+        apresentacao.btnSeguinte.PerformClick()
+        Assert.Equal("Ana", apresentacao.txtnome.Text)
         apresentacao.rdApelido.Checked = True
         apresentacao.BtnListar.PerformClick()
         Assert.Equal({"Costa ", "Silva ", "Costa "}, apresentacao.lstListar.Items.Cast(Of String))
@@ -85,22 +92,26 @@ Public Class TestesApresentacao
     End Sub
 
     <Fact>
-    Public Sub ProcGravar_GuardaNoContatoAtualSoComOsCamposObrigatorios()
-        Index = 1
+    Public Sub ProcGravar_GuardaNoContatoEncontradoSoComOsCamposObrigatorios()
+        ArrayAgenda(1).datadeNascimento = New Date(1990, 3, 4).ToLongDateString()
         Dim apresentacao = Abre()
+        apresentacao.TxtDados.Text = "Ana"
+        apresentacao.btnNome.PerformClick()
         apresentacao.txtnome.Text = "Maria"
         apresentacao.radMasculino.Checked = True
         Using respostas As New Respostas(DialogResult.OK)
-            apresentacao.ProcGravar(Index)
+            apresentacao.ProcGravar(1)
             Assert.Equal({"Registo Nº 1 foi salvo ou alterado. Por favor Siga para outro indice"}, respostas.Mensagens)
             apresentacao.txtnome.Text = "Outra"
             apresentacao.TxtCelular.Text = ""
-            apresentacao.ProcGravar(Index)
+            apresentacao.ProcGravar(1)
             Assert.Single(respostas.Mensagens)
         End Using
         Assert.Equal("Maria", ArrayAgenda(1).Nome)
         Assert.Equal("Masculino", ArrayAgenda(1).Sexo)
         Assert.Equal("911", ArrayAgenda(1).Celular)
+        Assert.Equal(New Date(1990, 3, 4).ToLongDateString(), ArrayAgenda(1).datadeNascimento)
+        Assert.Null(ArrayAgenda(14).Nome)
     End Sub
 
     <Fact>

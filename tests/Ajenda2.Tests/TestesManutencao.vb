@@ -13,8 +13,10 @@ Public Class TestesManutencao
     Public Sub BotaoManutencao_AbreAJanelaNoContatoAtual()
         Poe(0, "Ana")
         Poe(1, "Rui")
+        ArrayAgenda(1).datadeNascimento = New Date(1990, 3, 4).ToLongDateString()
         Index = 1
         Dim manutencao = Abre()
+        Assert.Equal(New Date(1990, 3, 4), manutencao.DateTimePicker1.Value.Date)
         Assert.Same(principal, manutencao.forminicial)
         Assert.False(principal.Visible)
         Assert.Equal("Rui", manutencao.txtnome.Text)
