@@ -137,15 +137,15 @@ Public Class frmPrincipal
 
             ' Going from opacity 1 down by 0.025 every 50 ms takes about 40 steps, roughly two
             ' seconds.
-            Dim size As Double = 1
+            Dim opacidade As Double = 1
             Do
                 Threading.Thread.Sleep(50)
                 ' Sleep blocks the UI thread, so DoEvents lets the window repaint between steps.
                 System.Windows.Forms.Application.DoEvents()
-                Me.Opacity = size
+                Me.Opacity = opacidade
                 Me.Refresh()
-                size -= 0.025
-            Loop While size >= 0.025
+                opacidade -= 0.025
+            Loop While opacidade >= 0.025
             ' Ends the process outright, so forms opened from here and the hidden main window do
             ' not keep it running.
             Environment.Exit(0)
@@ -169,15 +169,15 @@ Public Class frmPrincipal
 
         If (MsgBox("Tem a certeza que deseja fechar o programa?", MsgBoxStyle.YesNo, "Sair Da Aplicação !!!")) = MsgBoxResult.Yes Then
             ' Steps of 0.1 give about 10 steps at 50 ms each, roughly half a second.
-            Dim size As Double = 1
+            Dim opacidade As Double = 1
 
             Do
                 Threading.Thread.Sleep(50)
                 System.Windows.Forms.Application.DoEvents()
-                Me.Opacity = size
+                Me.Opacity = opacidade
                 Me.Refresh()
-                size -= 0.1
-            Loop While size >= 0.1
+                opacidade -= 0.1
+            Loop While opacidade >= 0.1
             Environment.Exit(0)
         End If
 
